@@ -1,0 +1,124 @@
+Public Class Thumbsform
+
+    Private Sub Thumbsform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Top = Form1.Top
+        ' Opens beside the main window, top-aligned with a 1 px gap.
+        Left = Form1.Left + Form1.Width + 1
+        drawthumbs()
+    End Sub
+    Public Sub drawthumbs()
+        Dim i As Integer
+        Dim newthumb As New PictureBox
+        Dim NewToolTip As New ToolTip()
+        FlowLayoutPanel1.Controls.Clear()
+        FlowLayoutPanel1.BackColor = Color.Black
+
+        For i = 0 To Form1.Picturelist.Items.Count - 1
+            If imagedata(i).visible = True Then
+
+                newthumb = New PictureBox
+                ' The column count comes from thumbsize: a 784 px panel at size 4 gives 784/4 - 10
+                ' = 186 px square thumbnails.
+                newthumb.Width = FlowLayoutPanel1.Width / My.Settings.thumbsize - 10
+                newthumb.Height = newthumb.Width
+
+                newthumb.SizeMode = PictureBoxSizeMode.Zoom
+                newthumb.BorderStyle = BorderStyle.None
+                newthumb.BackColor = Color.Black
+                newthumb.ImageLocation = Form1.folderlabel.Text + imagedata(i).filepath
+
+                Dim Buttonname As String
+
+                Select Case imagedata(i).score
+                    Case My.Settings.First And Awarded = True
+                        Buttonname = "First"
+                        newthumb.BorderStyle = BorderStyle.FixedSingle
+                        newthumb.BackColor = Color.Gold
+                    Case My.Settings.Second And Awarded = True
+                        Buttonname = "Second"
+                        newthumb.BorderStyle = BorderStyle.FixedSingle
+                        newthumb.BackColor = Color.Silver
+                    Case My.Settings.Third And Awarded = True
+                        Buttonname = "Third"
+                        newthumb.BorderStyle = BorderStyle.FixedSingle
+                        newthumb.BackColor = Color.DarkGoldenrod
+                    Case My.Settings.Highly And Awarded = True
+                        Buttonname = "Highly Commended"
+                        newthumb.BorderStyle = BorderStyle.FixedSingle
+                        newthumb.BackColor = Color.DeepSkyBlue
+                    Case My.Settings.Commended And Awarded = True
+                        Buttonname = "Commended"
+                        newthumb.BorderStyle = BorderStyle.FixedSingle
+                        newthumb.BackColor = Color.LightSkyBlue
+                    Case My.Settings.enter
+                        Buttonname = ""
+                        newthumb.BorderStyle = BorderStyle.None
+                        newthumb.BackColor = Color.Black
+                    Case Else
+                        Buttonname = imagedata(i).score.ToString
+                End Select
+
+                NewToolTip.SetToolTip(newthumb, imagedata(i).imagename + "  " + Buttonname)
+
+                AddHandler newthumb.MouseDown, AddressOf pbox_MouseDown
+
+                ' Runs after the award colours, so the selected entry's 3D border replaces any
+                ' award border; every entry sharing that filepath is marked.
+                If Form1.Picturelist.SelectedIndex <> -1 Then
+                    If imagedata(i).filepath = imagedata(Form1.Picturelist.SelectedIndex).filepath Then newthumb.BorderStyle = BorderStyle.Fixed3D
+                End If
+
+                FlowLayoutPanel1.Controls.Add(newthumb)
+                newthumb.Show()
+                FlowLayoutPanel1.Refresh()
+
+            End If
+        Next i
+        ' Each gallery redraw also rebuilds the shortlist, keeping it in step with scores and
+        ' visibility.
+        Thumbrepeatform.drawthumbs2()
+    End Sub
+
+    Sub pbox_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button = MouseButtons.Left Then
+
+            ' The clicked thumbnail is found by its full image location, so the folder prefix here
+            ' must match the one used when drawing.
+            Dim Buttonname As String = CType(sender, PictureBox).ImageLocation 'get info from the thumbnail clicked
+            Dim i As Integer
+            For i = 0 To Form1.Picturelist.Items.Count - 1
+                If Form1.folderlabel.Text + imagedata(i).filepath = Buttonname Then
+                    Form1.Picturelist.SelectedIndex = i
+                    imageform.showimage()
+                End If
+            Next
+            ' Redrawing moves the 3D border to the new selection.
+            drawthumbs()
+        End If
+        If e.Button = MouseButtons.Right Then
+
+            ' Right click cycles through 6, 5 and 4 columns; any other stored value is left
+            ' unchanged.
+            If My.Settings.thumbsize = 6 Then
+                My.Settings.thumbsize = 5
+            ElseIf My.Settings.thumbsize = 5 Then
+                My.Settings.thumbsize = 4
+            ElseIf My.Settings.thumbsize = 4 Then
+                My.Settings.thumbsize = 6
+            End If
+            drawthumbs()
+        End If
+    End Sub
+
+    Private Sub Thumbsform_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        buttonform.Button14.Text = "Thumbnails"
+        ' The shortlist has no control box, so it is hidden along with the gallery.
+        Thumbrepeatform.Visible = False
+    End Sub
+
+    Private Sub FlowLayoutPanel1_MouseEnter(sender As Object, e As EventArgs) Handles FlowLayoutPanel1.MouseEnter
+        ' Takes focus when the pointer enters so the mouse wheel scrolls the gallery without a
+        ' click first.
+        Focus()
+    End Sub
+End Class
