@@ -19,9 +19,9 @@ Module ProcsModule
         For Each filestring In My.Computer.FileSystem.GetFiles(path, FileIO.SearchOption.SearchTopLevelOnly, "*.jpg*")
             strname = My.Computer.FileSystem.GetName(filestring)
 
-            ' The leading backslash lets the path be appended straight to the folder text when
+            ' The leading separator lets the path be appended straight to the folder text when
             ' images are copied and loaded.
-            filedata.filepath = "\" & strname
+            filedata.filepath = System.IO.Path.DirectorySeparatorChar & strname
             totalfiles += 1
             seperator = 0
             last = strname.Length - 1
@@ -57,13 +57,13 @@ Module ProcsModule
             Exit Sub
         End If
 
+        ' Alphabetical order first, so that a set's entries stand together when RandomSort runs.
+        For first = 0 To imagedata.Count - 1
+            namelist.Add(imagedata.Item(first).imagename)
+        Next
+        trueSort(imagedata, namelist)
         If My.Settings.randomised Then 'randomise order
             RandomSort(imagedata)
-        Else                ' sequential order
-            For first = 0 To imagedata.Count - 1
-                namelist.Add(imagedata.Item(first).imagename)
-            Next
-            trueSort(imagedata, namelist)
         End If
         ' Rows go into the list box in imagedata order; samescores depends on that.
         For first = 0 To imagedata.Count - 1
@@ -301,6 +301,44 @@ Module ProcsModule
         Next
     End Sub
 
+    ''' <summary>
+    ''' The index of the entry and, with Totals = "same", of every entry in its set: the same
+    ''' owner and the same title less its last two characters, as samescores matches them.
+    ''' </summary>
+    Public Function entryset(ByVal index As Integer) As List(Of Integer)
+        Dim entries As New List(Of Integer)
+        Dim name1 As String = imagedata.Item(index).imagename
+        Dim name2 As String
+
+        For first As Integer = 0 To imagedata.Count - 1
+            If first = index Then
+                entries.Add(first)
+            ElseIf My.Settings.Totals = "same" And imagedata.Item(first).ownername = imagedata.Item(index).ownername Then
+                name2 = imagedata.Item(first).imagename
+                If name2.Substring(0, name2.Length - 2) = name1.Substring(0, name1.Length - 2) Then entries.Add(first)
+            End If
+        Next
+        Return entries
+    End Function
+
+    ''' <summary>
+    ''' Sets visible on the listed entries, written back as samescores writes records back, and
+    ''' returns how many of them changed.
+    ''' </summary>
+    Public Function setvisible(ByVal entries As List(Of Integer), ByVal show As Boolean) As Integer
+        Dim filedata As Filerecord
+        Dim changed As Integer = 0
+
+        For Each first As Integer In entries
+            filedata = imagedata.Item(first)
+            If filedata.visible <> show Then changed += 1
+            filedata.visible = show
+            imagedata.RemoveAt(first)
+            imagedata.Insert(first, filedata)
+        Next
+        Return changed
+    End Function
+
     Public Sub writedatafile()
         Dim first As Integer
         Dim file_writer As New StreamWriter(path & "\pictures.dat")
@@ -367,8 +405,18 @@ Module ProcsModule
         End If
     End Sub
 
+    ''' <summary>
+    ''' Puts array1 in alphabetical order of owner and, for one owner, of title; namelist holds each
+    ''' entry's title at the same index.
+    ''' </summary>
     Public Function trueSort(ByRef array1 As ArrayList, ByVal namelist As List(Of String)) As ArrayList
+        Dim entries As Object() = array1.ToArray()
+        Dim order = Enumerable.Range(0, entries.Length).OrderBy(Function(i) CStr(entries(i).ownername)).ThenBy(Function(i) namelist(i))
 
+        array1.Clear()
+        For Each first As Integer In order
+            array1.Add(entries(first))
+        Next
         Return (array1)
     End Function
 
@@ -400,7 +448,7 @@ Module ProcsModule
         My.Computer.FileSystem.WriteAllText(path & "\preview\preview.csv", Form1.compname.Text & " , " & Form1.roundname.Text & vbCrLf & vbCrLf, True, encode)
         ' one column list of image names for order
         My.Computer.FileSystem.WriteAllText(path & "\preview\preview.csv", "List of titles in play order" & vbCrLf & vbCrLf, True, encode)
-        For second = 0 To imagedata.Count - 1
+        For second As Integer = 0 To imagedata.Count - 1
             My.Computer.FileSystem.WriteAllText(path & "\preview\preview.csv", imagedata.Item(second).imagename + vbCrLf, True, encode)
         Next
         My.Computer.FileSystem.WriteAllText(path & "\preview\preview.HTM", " <html> <head> <title> Preview </title> </head> <body> " & vbCrLf, False, encode)

@@ -3,7 +3,7 @@ Public Class Randomchoiceform
         ' Opens 10 px inside the main window's top-left corner.
         Me.Top = Form1.Top + 10
         Me.Left = Form1.Left + 10
-        If random Then
+        If My.Settings.randomised Then
             CheckBox1.CheckState = CheckState.Checked
         Else
             CheckBox1.CheckState = CheckState.Unchecked
