@@ -451,10 +451,10 @@ Module ProcsModule
         For second As Integer = 0 To imagedata.Count - 1
             My.Computer.FileSystem.WriteAllText(path & "\preview\preview.csv", imagedata.Item(second).imagename + vbCrLf, True, encode)
         Next
-        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.HTM", " <html> <head> <title> Preview </title> </head> <body> " & vbCrLf, False, encode)
-        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.HTM", My.Settings.club & "   " & Form1.compname.Text & "   " & Form1.roundname.Text & " </title> </head> <body> <p align= ""left""> " & vbCrLf, True, encode)
-        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.HTM", "A list of files can be found in <a href=""preview.csv""> Preview.csv</a>  it may be opened with a spreadsheet or notepad <p align= ""left""> " & vbCrLf, True, encode)
-        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.HTM", " Images shown in display order, click any thumbnail to see full size <p align= ""left""> " & vbCrLf, True, encode)
+        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", " <html> <head> <title> Preview </title> </head> <body> " & vbCrLf, False, encode)
+        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", My.Settings.club & "   " & Form1.compname.Text & "   " & Form1.roundname.Text & " </title> </head> <body> <p align= ""left""> " & vbCrLf, True, encode)
+        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "A list of files can be found in <a href=""preview.csv""> Preview.csv</a>  it may be opened with a spreadsheet or notepad <p align= ""left""> " & vbCrLf, True, encode)
+        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", " Images shown in display order, click any thumbnail to see full size <p align= ""left""> " & vbCrLf, True, encode)
         For third = 0 To imagedata.Count - 1
             My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", imagedata.Item(third).imagename + vbCrLf + " ", True, encode)
             My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "<a href=""" + imagedata.Item(third).imagename + ".jpg "" target=""_blank"">" + vbCrLf, True, encode)
@@ -468,6 +468,6 @@ Module ProcsModule
             ' Disposing releases the file that Image.FromFile holds open.
             image.Dispose()
         Next
-        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.HTM", " </body>  </html>", True, encode)
+        My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", " </body>  </html>", True, encode)
     End Sub
 End Module

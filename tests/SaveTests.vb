@@ -137,6 +137,8 @@ Public Class SaveTests
         Assert.Contains("Spring , ", csv)
         Assert.Equal(2, csv.Count(Function(l) l = "Sunset"))
         Dim htm As String = IO.File.ReadAllText(IO.Path.Combine(preview, "preview.htm"))
+        Assert.StartsWith(" <html>", htm)
+        Assert.EndsWith("</html>", htm)
         Assert.Contains("width=""12"" height=""8""", htm)
         Assert.Contains("width=""13"" height=""9""", htm)
     End Sub
