@@ -1,28 +1,25 @@
 Public Class scorebuttons
-    ''' <summary>
-    ''' First, Second and Third go to one entry (one set in Panels mode) each.
-    ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If firstset Then
-            MsgBox("First has already been awarded.")
-        Else
-            firstset = placing(My.Settings.First)
-        End If
+        once(firstset, My.Settings.First, "First")
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If secondset Then
-            MsgBox("Second has already been awarded.")
-        Else
-            secondset = placing(My.Settings.Second)
-        End If
+        once(secondset, My.Settings.Second, "Second")
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If thirdset Then
-            MsgBox("Third has already been awarded.")
+        once(thirdset, My.Settings.Third, "Third")
+    End Sub
+
+    ''' <summary>
+    ''' First, Second and Third go to one entry (one set in Panels mode) each: placed becomes True
+    ''' once the placing is stored, and a second one is refused.
+    ''' </summary>
+    Sub once(ByRef placed As Boolean, value As Integer, name As String)
+        If placed Then
+            MsgBox(name & " has already been awarded.")
         Else
-            thirdset = placing(My.Settings.Third)
+            placed = placing(value)
         End If
     End Sub
 
