@@ -120,12 +120,13 @@ Module ProcsModule
             name1 = imagedata.Item(0).ownername
             name2 = imagedata.Item(0).imagename
             samenames = False
-            For first = 1 To imagedata.Count - 1
+            For first = 1 To imagedata.Count
                 name2 = name2.Substring(0, name2.Length - 2)
                 ' A row is written for the previous entry only when it did not continue a set, so
                 ' a run of matching entries gives one row with the shortened title and the score
-                ' of its first entry.
+                ' of its first entry; the last pass only writes the last entry's row.
                 If samenames = False Then My.Computer.FileSystem.WriteAllText(path & "\scores.csv", imagedata.Item(first - 1).ownername + "," + name2 + "," + imagedata.Item(first - 1).score.ToString + vbCrLf, True, encode)
+                If first = imagedata.Count Then Exit For
                 samenames = True
                 If Not (imagedata.Item(first).ownername = name1) Then
                     samenames = False

@@ -113,14 +113,14 @@ Public Class SaveTests
 
     <Fact>
     Public Sub PanelScoresGiveOneRowPerSet()
-        LoadPictures("Ann%Castle 1", "Ann%Castle 2", "Bob%Forest 1", "Bob%Forest 2")
+        LoadPictures("Ann%Castle 1", "Ann%Castle 2", "Bob%Forest 1", "Bob%Forest 2", "Cat%Sunset")
         Settings.Totals = "same"
-        SetScores(9, 9, 4, 4)
+        SetScores(9, 9, 4, 4, 15)
 
         write_score(True)
 
         Dim sets As String() = IO.File.ReadAllLines(IO.Path.Combine(folder, "scores.csv")).SkipWhile(Function(l) l <> " Set Scores").Skip(1).Where(Function(l) l <> "").ToArray()
-        Assert.Equal({"Ann,Castle,9", "Bob,Forest,4"}, sets)
+        Assert.Equal({"Ann,Castle,9", "Bob,Forest,4", "Cat,Suns,15"}, sets)
     End Sub
 
     <Fact>
