@@ -15,6 +15,8 @@ Public Class imageform
         If screens.Length = 1 Then
             Me.Top = 0
             Me.Left = 0
+            ' The screen's size now: Mono maximizes only later, and the banner is placed from it.
+            Me.Size = me_screen.Bounds.Size
             Me.WindowState = FormWindowState.Maximized
             Cursor.Hide()
         Else
