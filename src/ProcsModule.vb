@@ -271,6 +271,7 @@ Module ProcsModule
                 Form1.Picturelist.Items.Add(imagedata.Item(third).imagename)
             Next
         Else
+            file_reader.Dispose()
             MsgBox("Incorrect data file version.")
         End If
     End Sub
@@ -340,6 +341,21 @@ Module ProcsModule
         Return changed
     End Function
 
+    ''' <summary>
+    ''' Releases a gallery's thumbnails and the pictures they loaded before the gallery is redrawn.
+    ''' The thumbnail whose click began the redraw goes when its button is up: Mono loses the next
+    ''' click if it goes before.
+    ''' </summary>
+    Public Sub disposethumbs(ByVal panel As FlowLayoutPanel)
+        For Each oldthumb As PictureBox In panel.Controls.OfType(Of PictureBox).ToArray()
+            Dim release As Action = Sub()
+                                        If oldthumb.Image IsNot Nothing Then oldthumb.Image.Dispose()
+                                        oldthumb.Dispose()
+                                    End Sub
+            If oldthumb.Capture Then AddHandler oldthumb.MouseUp, Sub() release() Else release()
+        Next
+    End Sub
+
     Public Sub writedatafile()
         Dim first As Integer
         Dim file_writer As New StreamWriter(path & "\pictures.dat")
@@ -398,6 +414,7 @@ Module ProcsModule
                 Form1.setdisplayupdate()
                 MsgBox("Settings copied from " & filepath)
             Else
+                file_reader.Dispose()
                 MsgBox("Incorrect data file version.")
             End If
         Else
@@ -432,6 +449,8 @@ Module ProcsModule
         End If
         My.Computer.FileSystem.CreateDirectory(path & "\preview")
         Dim image_name_only As String
+        ' The name each entry's copy has in the preview folder, for the links and thumbnails.
+        Dim copynames As New List(Of String)
         For first = 0 To imagedata.Count - 1
             ' LTrim drops leading spaces from the title before it becomes a file name.
             image_name_only = LTrim(imagedata.Item(first).imagename)
@@ -443,6 +462,7 @@ Module ProcsModule
             End If
             ' Overwrite is off, so a name already in the preview folder throws.
             My.Computer.FileSystem.CopyFile(Form1.folderlabel.Text + imagedata.Item(first).filepath, path & "\preview\" & image_name_only & ".jpg", False)
+            copynames.Add(image_name_only)
         Next
         My.Computer.FileSystem.WriteAllText(path & "\preview\preview.csv", My.Settings.club & vbCrLf & vbCrLf, False, encode)
         'write competition title in file
@@ -458,13 +478,13 @@ Module ProcsModule
         My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", " Images shown in display order, click any thumbnail to see full size <p align= ""left""> " & vbCrLf, True, encode)
         For third = 0 To imagedata.Count - 1
             My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", imagedata.Item(third).imagename + vbCrLf + " ", True, encode)
-            My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "<a href=""" + imagedata.Item(third).imagename + ".jpg "" target=""_blank"">" + vbCrLf, True, encode)
+            My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "<a href=""" + copynames(third) + ".jpg "" target=""_blank"">" + vbCrLf, True, encode)
             Dim image As System.Drawing.Image = System.Drawing.Image.FromFile(Form1.folderlabel.Text + imagedata.Item(third).filepath)
             Dim image_width As Integer = CInt(image.PhysicalDimension.Width)
             Dim image_height As Integer = CInt(image.PhysicalDimension.Height)
             ' Thumbnails are a tenth of full size; the / operator gives a Double, so a width of
             ' 4032 is written as "403.2".
-            My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "<img src=""" + imagedata.Item(third).imagename + ".jpg "" width=""" + (image_width / 10).ToString + """ height=""" + (image_height / 10).ToString + """ border=""1"" />" + vbCrLf, True, encode)
+            My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "<img src=""" + copynames(third) + ".jpg "" width=""" + (image_width / 10).ToString + """ height=""" + (image_height / 10).ToString + """ border=""1"" />" + vbCrLf, True, encode)
             My.Computer.FileSystem.WriteAllText(path & "\preview\preview.htm", "</a> <p align= ""left""> " & vbCrLf, True, encode)
             ' Disposing releases the file that Image.FromFile holds open.
             image.Dispose()

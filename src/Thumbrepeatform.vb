@@ -14,6 +14,7 @@ Public Class Thumbrepeatform
         Dim i As Integer
 
         Dim newthumb As New PictureBox
+        disposethumbs(FlowLayoutPanel1)
         FlowLayoutPanel1.Controls.Clear()
 
 

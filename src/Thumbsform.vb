@@ -1,4 +1,6 @@
 Public Class Thumbsform
+    ' One tooltip serves every redraw; it is emptied before each redraw and disposed with the form.
+    Private ReadOnly NewToolTip As New ToolTip()
 
     Private Sub Thumbsform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Top = Form1.Top
@@ -9,7 +11,8 @@ Public Class Thumbsform
     Public Sub drawthumbs()
         Dim i As Integer
         Dim newthumb As New PictureBox
-        Dim NewToolTip As New ToolTip()
+        NewToolTip.RemoveAll()
+        disposethumbs(FlowLayoutPanel1)
         FlowLayoutPanel1.Controls.Clear()
         FlowLayoutPanel1.BackColor = Color.Black
 
@@ -29,24 +32,25 @@ Public Class Thumbsform
 
                 Dim Buttonname As String
 
+                ' Until an award is given the placings stand at -1, which no score takes.
                 Select Case imagedata(i).score
-                    Case My.Settings.First And Awarded = True
+                    Case If(Awarded, My.Settings.First, -1)
                         Buttonname = "First"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.Gold
-                    Case My.Settings.Second And Awarded = True
+                    Case If(Awarded, My.Settings.Second, -1)
                         Buttonname = "Second"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.Silver
-                    Case My.Settings.Third And Awarded = True
+                    Case If(Awarded, My.Settings.Third, -1)
                         Buttonname = "Third"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.DarkGoldenrod
-                    Case My.Settings.Highly And Awarded = True
+                    Case If(Awarded, My.Settings.Highly, -1)
                         Buttonname = "Highly Commended"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.DeepSkyBlue
-                    Case My.Settings.Commended And Awarded = True
+                    Case If(Awarded, My.Settings.Commended, -1)
                         Buttonname = "Commended"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.LightSkyBlue
@@ -112,6 +116,7 @@ Public Class Thumbsform
 
     Private Sub Thumbsform_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         buttonform.Button14.Text = "Thumbnails"
+        NewToolTip.Dispose()
         ' The shortlist has no control box, so it is hidden along with the gallery.
         Thumbrepeatform.Visible = False
     End Sub

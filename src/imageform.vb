@@ -128,8 +128,8 @@ Public Class imageform
         Showtimer.Interval = My.Settings.showtime * 1000
         ' Remembered so the timed show stops after one full lap back to this entry.
         firstimage = Form1.Picturelist.SelectedIndex
-        If Form1.Picturelist.SelectedIndex = Form1.Picturelist.Items.Count - 1 Then Form1.Picturelist.SelectedIndex = -1
         Do
+            If Form1.Picturelist.SelectedIndex = Form1.Picturelist.Items.Count - 1 Then Form1.Picturelist.SelectedIndex = -1
             Form1.Picturelist.SelectedIndex += 1
         Loop Until imagedata(Form1.Picturelist.SelectedIndex).visible = True
         showimage()
@@ -147,8 +147,8 @@ Public Class imageform
         Else
             ' A show begun before any image was shown ends when it returns to entry 0.
             If firstimage = -1 Then firstimage = 0
-            If Form1.Picturelist.SelectedIndex = Form1.Picturelist.Items.Count - 1 Then Form1.Picturelist.SelectedIndex = -1
             Do
+                If Form1.Picturelist.SelectedIndex = Form1.Picturelist.Items.Count - 1 Then Form1.Picturelist.SelectedIndex = -1
                 Form1.Picturelist.SelectedIndex += 1
             Loop Until imagedata(Form1.Picturelist.SelectedIndex).visible = True
             showimage()

@@ -141,5 +141,7 @@ Public Class SaveTests
         Assert.EndsWith("</html>", htm)
         Assert.Contains("width=""12"" height=""8""", htm)
         Assert.Contains("width=""13"" height=""9""", htm)
+        Assert.Contains("<a href=""Sunset 1.jpg """, htm)
+        Assert.Contains("<img src=""Sunset 1.jpg """, htm)
     End Sub
 End Class

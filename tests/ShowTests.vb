@@ -144,9 +144,15 @@ Public Class ShowTests
                      Forms.Winnersform.ListBox1.Items.Cast(Of String))
     End Sub
 
+    Private Sub Hide(index As Integer)
+        Dim filedata As Filerecord = Entry(index)
+        filedata.visible = False
+        imagedata(index) = filedata
+    End Sub
+
     <Fact>
     Public Sub TimerButtonStartsAndStopsTheTimedShow()
-        StartShow("Ann%Sunset", "Bob%Tree")
+        StartShow("Ann%Sunset", "Bob%Tree", "Cat%Sea")
 
         Forms.buttonform.Button3.PerformClick()
         Assert.Equal("Stop Timer", Forms.buttonform.Button3.Text)
@@ -156,16 +162,35 @@ Public Class ShowTests
         Forms.buttonform.Button3.PerformClick()
         Assert.Equal("Start Timer", Forms.buttonform.Button3.Text)
         Assert.False(Forms.imageform.Showtimer.Enabled)
+
+        ' Hidden entries at the end of the list are passed over, back to the first.
+        Hide(2)
+        Forms.imageform.timerun()
+        Assert.Equal(1, Forms.Form1.Picturelist.SelectedIndex)
+        GetType(imageform).GetMethod("Showtimer_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.imageform, {Nothing, EventArgs.Empty})
+        Assert.Equal(0, Forms.Form1.Picturelist.SelectedIndex)
+
+        Hide(1)
+        Forms.imageform.timerun()
+        Assert.Equal(0, Forms.Form1.Picturelist.SelectedIndex)
     End Sub
 
     <Fact>
     Public Sub ThumbnailsButtonOpensAndClosesTheGallery()
+        Settings.enter = 0
         StartShow("Ann%Sunset", "Bob%Tree")
 
         Forms.buttonform.Button14.PerformClick()
         Assert.True(Forms.Thumbsform.Visible)
         Assert.Equal(2, Forms.Thumbsform.FlowLayoutPanel1.Controls.Count)
+        Assert.Equal(Color.Black, Forms.Thumbsform.FlowLayoutPanel1.Controls(0).BackColor)
         Assert.NotEqual("Thumbnails", Forms.buttonform.Button14.Text)
+
+        Dim thumb As Control = Forms.Thumbsform.FlowLayoutPanel1.Controls(0)
+        Dim shortlisted As Control = Forms.Thumbrepeatform.FlowLayoutPanel1.Controls(0)
+        Forms.Thumbsform.drawthumbs()
+        Assert.True(thumb.IsDisposed)
+        Assert.True(shortlisted.IsDisposed)
 
         Forms.buttonform.Button14.PerformClick()
         Assert.False(Application.OpenForms.Cast(Of Form).Any(Function(f) TypeOf f Is Thumbsform))
