@@ -454,13 +454,14 @@ Module ProcsModule
         For first = 0 To imagedata.Count - 1
             ' LTrim drops leading spaces from the title before it becomes a file name.
             image_name_only = LTrim(imagedata.Item(first).imagename)
-            If My.Computer.FileSystem.FileExists(path & "\preview\" & image_name_only & ".jpg") Then
+            Do While My.Computer.FileSystem.FileExists(path & "\preview\" & image_name_only & ".jpg")
                 ' Str puts a space before a positive number, so a second "Sunset" becomes "Sunset
-                ' 1"; x counts across all duplicates, not per title.
-                image_name_only = image_name_only & Str(x)
+                ' 1", or "Sunset 2" where a "Sunset 1" is there; x counts across all duplicates,
+                ' not per title.
+                image_name_only = LTrim(imagedata.Item(first).imagename) & Str(x)
                 x += 1
-            End If
-            ' Overwrite is off, so a name already in the preview folder throws.
+            Loop
+            ' Overwrite is off; the name found above is not yet in the preview folder.
             My.Computer.FileSystem.CopyFile(Form1.folderlabel.Text + imagedata.Item(first).filepath, path & "\preview\" & image_name_only & ".jpg", False)
             copynames.Add(image_name_only)
         Next

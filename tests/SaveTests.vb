@@ -125,7 +125,7 @@ Public Class SaveTests
 
     <Fact>
     Public Sub PreviewFolderHoldsCopiesListAndSizes()
-        LoadPictures("Ann%Sunset", "Bob%Sunset")
+        LoadPictures("Ann%Sunset", "Bob%Sunset", "Abe%Sunset 1")
         Forms.Form1.compname.Text = "Spring"
 
         writejudgeslist()
@@ -141,7 +141,7 @@ Public Class SaveTests
         Assert.EndsWith("</html>", htm)
         Assert.Contains("width=""12"" height=""8""", htm)
         Assert.Contains("width=""13"" height=""9""", htm)
-        Assert.Contains("<a href=""Sunset 1.jpg """, htm)
-        Assert.Contains("<img src=""Sunset 1.jpg """, htm)
+        Assert.Contains("<a href=""Sunset 2.jpg """, htm)
+        Assert.Contains("<img src=""Sunset 2.jpg """, htm)
     End Sub
 End Class
