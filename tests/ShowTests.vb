@@ -144,12 +144,6 @@ Public Class ShowTests
                      Forms.Winnersform.ListBox1.Items.Cast(Of String))
     End Sub
 
-    Private Sub Hide(index As Integer)
-        Dim filedata As Filerecord = Entry(index)
-        filedata.visible = False
-        imagedata(index) = filedata
-    End Sub
-
     <Fact>
     Public Sub TimerButtonStartsAndStopsTheTimedShow()
         StartShow("Ann%Sunset", "Bob%Tree", "Cat%Sea")
@@ -164,13 +158,13 @@ Public Class ShowTests
         Assert.False(Forms.imageform.Showtimer.Enabled)
 
         ' Hidden entries at the end of the list are passed over, back to the first.
-        Hide(2)
+        setvisible(entryset(2), False)
         Forms.imageform.timerun()
         Assert.Equal(1, Forms.Form1.Picturelist.SelectedIndex)
         GetType(imageform).GetMethod("Showtimer_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.imageform, {Nothing, EventArgs.Empty})
         Assert.Equal(0, Forms.Form1.Picturelist.SelectedIndex)
 
-        Hide(1)
+        setvisible(entryset(1), False)
         Forms.imageform.timerun()
         Assert.Equal(0, Forms.Form1.Picturelist.SelectedIndex)
     End Sub
