@@ -42,9 +42,7 @@ Module ProcsModule
                 filedata.ownername = strname.Substring(0, seperator)
             Else
                 ' name is picture_name.jpg  no owner seperator
-                Dim p As String = strname
-                Dim namevar As String = p.Substring(0, p.Length - 4)
-                filedata.imagename = namevar
+                filedata.imagename = strname.Substring(0, strname.Length - 4)
                 filedata.ownername = ""
             End If
             filedata.score = My.Settings.enter

@@ -13,7 +13,7 @@ Public Class Thumbrepeatform
     Public Sub drawthumbs2()
         Dim i As Integer
 
-        Dim newthumb As New PictureBox
+        Dim newthumb As PictureBox
         disposethumbs(FlowLayoutPanel1)
         FlowLayoutPanel1.Controls.Clear()
 

@@ -10,7 +10,7 @@ Public Class Thumbsform
     End Sub
     Public Sub drawthumbs()
         Dim i As Integer
-        Dim newthumb As New PictureBox
+        Dim newthumb As PictureBox
         NewToolTip.RemoveAll()
         disposethumbs(FlowLayoutPanel1)
         FlowLayoutPanel1.Controls.Clear()

@@ -1,5 +1,4 @@
 Public Class imageform
-    Dim fullpath As String
     Dim cont As Boolean
     Dim firstimage As Integer
 
