@@ -47,7 +47,7 @@ Public Class Form1
         AboutBox1.Show()
     End Sub
 
-    Private Sub RandomisationToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles RandomisationToolStripMenuItem.Click
+    Private Sub RandomisationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RandomisationToolStripMenuItem.Click
         randomising()
     End Sub
 

@@ -30,39 +30,39 @@ Public Class Thumbsform
                 newthumb.BackColor = Color.Black
                 newthumb.ImageLocation = Form1.folderlabel.Text + imagedata(i).filepath
 
-                Dim Buttonname As String
+                Dim Awardname As String
 
                 ' Until an award is given the placings stand at -1, which no score takes.
                 Select Case imagedata(i).score
                     Case If(Awarded, My.Settings.First, -1)
-                        Buttonname = "First"
+                        Awardname = "First"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.Gold
                     Case If(Awarded, My.Settings.Second, -1)
-                        Buttonname = "Second"
+                        Awardname = "Second"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.Silver
                     Case If(Awarded, My.Settings.Third, -1)
-                        Buttonname = "Third"
+                        Awardname = "Third"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.DarkGoldenrod
                     Case If(Awarded, My.Settings.Highly, -1)
-                        Buttonname = "Highly Commended"
+                        Awardname = "Highly Commended"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.DeepSkyBlue
                     Case If(Awarded, My.Settings.Commended, -1)
-                        Buttonname = "Commended"
+                        Awardname = "Commended"
                         newthumb.BorderStyle = BorderStyle.FixedSingle
                         newthumb.BackColor = Color.LightSkyBlue
                     Case My.Settings.enter
-                        Buttonname = ""
+                        Awardname = ""
                         newthumb.BorderStyle = BorderStyle.None
                         newthumb.BackColor = Color.Black
                     Case Else
-                        Buttonname = imagedata(i).score.ToString
+                        Awardname = imagedata(i).score.ToString
                 End Select
 
-                NewToolTip.SetToolTip(newthumb, imagedata(i).imagename + "  " + Buttonname)
+                NewToolTip.SetToolTip(newthumb, imagedata(i).imagename + "  " + Awardname)
 
                 AddHandler newthumb.MouseDown, AddressOf pbox_MouseDown
 
@@ -88,10 +88,10 @@ Public Class Thumbsform
 
             ' The clicked thumbnail is found by its full image location, so the folder prefix here
             ' must match the one used when drawing.
-            Dim Buttonname As String = CType(sender, PictureBox).ImageLocation 'get info from the thumbnail clicked
+            Dim Thumblocation As String = CType(sender, PictureBox).ImageLocation 'get info from the thumbnail clicked
             Dim i As Integer
             For i = 0 To Form1.Picturelist.Items.Count - 1
-                If Form1.folderlabel.Text + imagedata(i).filepath = Buttonname Then
+                If Form1.folderlabel.Text + imagedata(i).filepath = Thumblocation Then
                     Form1.Picturelist.SelectedIndex = i
                     imageform.showimage()
                 End If

@@ -1,12 +1,12 @@
 Public Class Totalchoiceform
     Private Sub Choosenone_Click(sender As Object, e As EventArgs) Handles Choosenone.Click
         Panel1.Enabled = True
-        My.Settings.totals = "normal"
+        My.Settings.Totals = "normal"
     End Sub
 
     Private Sub Choosesame_Click(sender As Object, e As EventArgs) Handles Choosesame.Click
         Panel1.Enabled = True
-        My.Settings.totals = "same"
+        My.Settings.Totals = "same"
     End Sub
 
     ''' <summary>
@@ -14,7 +14,7 @@ Public Class Totalchoiceform
     ''' panel blocks placings.
     ''' </summary>
     Private Sub Chooseadd_CheckedChanged(sender As Object, e As EventArgs) Handles Chooseadd.CheckedChanged
-        My.Settings.totals = "add"
+        My.Settings.Totals = "add"
         choosenum.Checked = True
         Panel1.Enabled = False
     End Sub
@@ -22,19 +22,19 @@ Public Class Totalchoiceform
     Private Sub Totalchoiceform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Top = Form1.Top + 10
         Me.Left = Form1.Left + 10
-        If My.Settings.totals = "normal" Then
+        If My.Settings.Totals = "normal" Then
             Choosenone.Checked = True
             Panel1.Enabled = True
         End If
 
         ' Setting Checked raises the handlers, which write the settings back. This block runs
         ' before the scoretype test, so that test sees the forced "20".
-        If My.Settings.totals = "add" Then
+        If My.Settings.Totals = "add" Then
             Chooseadd.Checked = True
             choosenum.Checked = True
             Panel1.Enabled = False
         End If
-        If My.Settings.totals = "same" Then
+        If My.Settings.Totals = "same" Then
             Choosesame.Checked = True
             Panel1.Enabled = True
         End If
