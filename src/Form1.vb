@@ -107,11 +107,11 @@ Public Class Form1
         If My.Settings.Totals = "same" Then x = "Panels"
         If My.Settings.Totals = "add" Then x = "Battle"
         totalslabel.Text = "Mode: " & x
-        ' Only a value of exactly "1" takes the singular.
-        If My.Settings.showtime = "1" Then x = " second" Else x = " seconds"
+        ' Only a value of exactly 1 takes the singular.
+        If My.Settings.showtime = 1 Then x = " second" Else x = " seconds"
         displaytimelabel.Text = "Display: " & My.Settings.showtime.ToString & x
-        ' A title time of "0" means no titles are shown, and "1" takes the singular.
-        If My.Settings.titletime = "0" Then x = " no titles" Else If My.Settings.titletime = "1" Then x = " 1 second" Else x = My.Settings.titletime.ToString & " seconds"
+        ' A title time of 0 means no titles are shown, and 1 takes the singular.
+        If My.Settings.titletime = 0 Then x = " no titles" Else If My.Settings.titletime = 1 Then x = " 1 second" Else x = My.Settings.titletime.ToString & " seconds"
         titletimelable.Text = "Title :  " & x
         If My.Settings.randomised Then x = "on" Else x = "off"
         sortorderlabel.Text = "Randomisation: " + x
@@ -144,7 +144,7 @@ Public Class Form1
 
     Private Sub Panel1_MouseClick(sender As Object, e As MouseEventArgs) Handles Panel1.MouseClick, thirdscorelabel.MouseClick, secondscorelabel.MouseClick, Firstscorelabel.MouseClick, highlyscorelabel.MouseClick, commendedscorelabel.MouseClick, enterscorelabel.MouseClick
         ' 1,2,3 scoring opens the scores form. Any other type opens the mode form.
-        If My.Settings.scoretype = 123 Then scoring() Else calculating()
+        If My.Settings.scoretype = "123" Then scoring() Else calculating()
     End Sub
 
     Private Sub Panel3_MouseClick(sender As Object, e As MouseEventArgs) Handles Panel3.MouseClick, totalslabel.MouseClick
