@@ -7,20 +7,17 @@ Public Class Randomchoiceform
             CheckBox1.CheckState = CheckState.Checked
         Else
             CheckBox1.CheckState = CheckState.Unchecked
-            random = False
         End If
     End Sub
 
     ''' <summary>
-    ''' Closing by any route, not only OK, saves the choice to settings and the shared flag.
+    ''' Closing by any route, not only OK, saves the choice to settings.
     ''' </summary>
     Private Sub Randomchoiceform_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         If CheckBox1.CheckState = CheckState.Checked Then
             My.Settings.randomised = True
-            random = True
         Else
             My.Settings.randomised = False
-            random = False
         End If
         Form1.setdisplayupdate()
         ' The list is rebuilt only when redraw is set.

@@ -18,7 +18,6 @@ Module StructureModule
     Public Awarded As Boolean = False
     Public scored As Boolean = False
     Public mode As String = "standard"
-    Public random As Boolean = True
     Public redraw As Boolean = False
     Public firstset As Boolean = False
     Public secondset As Boolean = False
